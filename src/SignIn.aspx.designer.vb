@@ -57,27 +57,23 @@ Public Class webcomponent_googlesignin_signin_aspx
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control3() As HtmlTitle
-        Dim title As New HtmlTitle()
-        Return title
+        Return New HtmlTitle()
     End Function
 
     <DebuggerNonUserCode>
     Private Function __BuildControl__control2() As HtmlHead
         Dim head As New HtmlHead("head")
-        Dim title As HtmlTitle
         Dim parser As IParserAccessor = head
         parser.AddParsedSubObject(New LiteralControl(vbCrLf & "    <script src=""Resources.Gizmox.WebGUI.Forms.Skins.CommonSkin.Interfaces.js.wgx"" type=""text/javascript""></script>" & vbCrLf & vbTab))
-        title = __BuildControl__control3()
-        parser.AddParsedSubObject(title)
+        parser.AddParsedSubObject(__BuildControl__control3())
         Return head
     End Function
 
     <DebuggerNonUserCode>
     Private Sub __BuildControlTree(ByVal __ctrl As webcomponent_googlesignin_signin_aspx)
         Me.InitializeCulture()
-        Dim head As HtmlHead = __BuildControl__control2()
         Dim parser As IParserAccessor = __ctrl
-        parser.AddParsedSubObject(head)
+        parser.AddParsedSubObject(__BuildControl__control2())
         __ctrl.SetRenderMethodDelegate(New RenderMethod(AddressOf __Render__control1))
     End Sub
 
